@@ -82,6 +82,16 @@ Partial Public Class Form1
     Friend WithEvents KryptonBorderEdge1 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
     Friend WithEvents KryptonBorderEdge2 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
     Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonBorderEdge3 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents a1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a5 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a6 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a7 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a8 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents a9 As ComponentFactory.Krypton.Toolkit.KryptonButton
 #End Region
 
 End Class
