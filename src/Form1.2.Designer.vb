@@ -59,10 +59,13 @@ Partial Class Form1
         Me.NumericUpDown5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown5.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown5.Location = New System.Drawing.Point(328, 28)
+        Me.NumericUpDown5.Maximum = New Decimal(New Integer() {64, 0, 0, 0})
+        Me.NumericUpDown5.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown5.Name = "NumericUpDown5"
         Me.NumericUpDown5.Size = New System.Drawing.Size(72, 22)
         Me.NumericUpDown5.TabIndex = 12
         Me.NumericUpDown5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown5.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'GroupBox30
         '
@@ -281,11 +284,13 @@ Partial Class Form1
         Me.NumericUpDown1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown1.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown1.Location = New System.Drawing.Point(152, 52)
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {4000, 0, 0, 0})
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDown1.Size = New System.Drawing.Size(63, 22)
         Me.NumericUpDown1.TabIndex = 49
         Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown1.Value = New Decimal(New Integer() {400, 0, 0, 0})
         '
         'GroupBox14
         '
@@ -367,10 +372,12 @@ Partial Class Form1
         Me.NumericUpDown3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown3.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown3.Location = New System.Drawing.Point(235, 141)
+        Me.NumericUpDown3.Maximum = New Decimal(New Integer() {60000, 0, 0, 0})
         Me.NumericUpDown3.Name = "NumericUpDown3"
         Me.NumericUpDown3.Size = New System.Drawing.Size(72, 22)
         Me.NumericUpDown3.TabIndex = 8
         Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown3.Value = New Decimal(New Integer() {20000, 0, 0, 0})
         '
         'kryptonlabel8
         '
@@ -388,11 +395,13 @@ Partial Class Form1
         Me.NumericUpDown2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown2.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown2.Location = New System.Drawing.Point(235, 87)
+        Me.NumericUpDown2.Maximum = New Decimal(New Integer() {60000, 0, 0, 0})
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDown2.Size = New System.Drawing.Size(72, 22)
         Me.NumericUpDown2.TabIndex = 2
         Me.NumericUpDown2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown2.Value = New Decimal(New Integer() {5000, 0, 0, 0})
         '
         'NumericUpDown4
         '
@@ -400,10 +409,12 @@ Partial Class Form1
         Me.NumericUpDown4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown4.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown4.Location = New System.Drawing.Point(235, 113)
+        Me.NumericUpDown4.Maximum = New Decimal(New Integer() {60000, 0, 0, 0})
         Me.NumericUpDown4.Name = "NumericUpDown4"
         Me.NumericUpDown4.Size = New System.Drawing.Size(72, 22)
         Me.NumericUpDown4.TabIndex = 6
         Me.NumericUpDown4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown4.Value = New Decimal(New Integer() {20000, 0, 0, 0})
         '
         'kryptonlabel7
         '
@@ -470,6 +481,7 @@ Partial Class Form1
         Me.NumericUpDown6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown6.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown6.Location = New System.Drawing.Point(234, 27)
+        Me.NumericUpDown6.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
         Me.NumericUpDown6.Name = "NumericUpDown6"
         Me.NumericUpDown6.Size = New System.Drawing.Size(72, 22)
         Me.NumericUpDown6.TabIndex = 19
@@ -491,6 +503,7 @@ Partial Class Form1
         Me.NumericUpDown7.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown7.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown7.Location = New System.Drawing.Point(234, 58)
+        Me.NumericUpDown7.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
         Me.NumericUpDown7.Name = "NumericUpDown7"
         Me.NumericUpDown7.Size = New System.Drawing.Size(72, 22)
         Me.NumericUpDown7.TabIndex = 20
@@ -654,6 +667,7 @@ Partial Class Form1
         Me.ComboBox10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox10.ForeColor = System.Drawing.Color.Black
         Me.ComboBox10.FormattingEnabled = True
+        Me.ComboBox10.Items.AddRange(New Object() {"Fast computer, fast connection", "Fast computer, slow connection", "Slow computer, fast connection", "Slow computer, slow connection"})
         Me.ComboBox10.Location = New System.Drawing.Point(159, 202)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -445,6 +445,7 @@ Partial Public Class Form1
         Me.ComboBox1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox1.ForeColor = System.Drawing.Color.Black
         Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {"Application launch only", "Boot only", "Application launch and boot"})
         Me.ComboBox1.Location = New System.Drawing.Point(180, 21)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(289, 22)
@@ -462,6 +463,7 @@ Partial Public Class Form1
         Me.ComboBox2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox2.ForeColor = System.Drawing.Color.Black
         Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Items.AddRange(New Object() {"Application launch only", "Boot only", "Application launch and boot"})
         Me.ComboBox2.Location = New System.Drawing.Point(180, 49)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(289, 22)
@@ -492,6 +494,7 @@ Partial Public Class Form1
         Me.ComboBox3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox3.ForeColor = System.Drawing.Color.Black
         Me.ComboBox3.FormattingEnabled = True
+        Me.ComboBox3.Items.AddRange(New Object() {"Small MFT zone (12.5% of the volume)", "Medium MFT zone (25% of the volume)", "Large MFT zone (37.5% of the volume)", "Maximum MFT zone (50% of the volume)"})
         Me.ComboBox3.Location = New System.Drawing.Point(142, 22)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(327, 22)
@@ -539,6 +542,7 @@ Partial Public Class Form1
         Me.ComboBox6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox6.ForeColor = System.Drawing.Color.Black
         Me.ComboBox6.FormattingEnabled = True
+        Me.ComboBox6.Items.AddRange(New Object() {"128 KB", "256 KB", "512 KB", "1024 KB", "2048 KB"})
         Me.ComboBox6.Location = New System.Drawing.Point(253, 20)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(216, 22)
@@ -549,6 +553,7 @@ Partial Public Class Form1
         Me.ComboBox8.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox8.ForeColor = System.Drawing.Color.Black
         Me.ComboBox8.FormattingEnabled = True
+        Me.ComboBox8.Items.AddRange(New Object() {"128 KB", "256 KB", "512 KB", "1024 KB", "2048 KB"})
         Me.ComboBox8.Location = New System.Drawing.Point(253, 51)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(216, 22)
@@ -600,6 +605,7 @@ Partial Public Class Form1
         Me.ComboBox5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox5.ForeColor = System.Drawing.Color.Black
         Me.ComboBox5.FormattingEnabled = True
+        Me.ComboBox5.Items.AddRange(New Object() {"System cache pool: Windows default", "System cache pool: maximum size"})
         Me.ComboBox5.Location = New System.Drawing.Point(284, 20)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -643,6 +649,7 @@ Partial Public Class Form1
         Me.ComboBox4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox4.ForeColor = System.Drawing.Color.Black
         Me.ComboBox4.FormattingEnabled = True
+        Me.ComboBox4.Items.AddRange(New Object() {"128 KB", "256 KB", "512 KB", "1024 KB", "2048 KB", "4096 KB"})
         Me.ComboBox4.Location = New System.Drawing.Point(235, 21)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -653,6 +660,7 @@ Partial Public Class Form1
         Me.NumericUpDown11.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown11.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown11.Location = New System.Drawing.Point(128, 22)
+        Me.NumericUpDown11.Maximum = New Decimal(New Integer() {8192, 0, 0, 0})
         Me.NumericUpDown11.Name = "NumericUpDown11"
         Me.NumericUpDown11.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDown11.Size = New System.Drawing.Size(69, 22)

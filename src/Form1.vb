@@ -192,6 +192,7 @@ Partial Public Class Form1
         Me.ComboBox7.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox7.ForeColor = System.Drawing.Color.Black
         Me.ComboBox7.FormattingEnabled = True
+        Me.ComboBox7.Items.AddRange(New Object() {"Dial-up modem (56 Kbps)", "ISDN (128 Kbps)", "DSL (1 Mbps)", "Cable (6 Mbps)", "LAN, T1 or faster (30 Mbps)"})
         Me.ComboBox7.Location = New System.Drawing.Point(143, 353)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -409,10 +410,13 @@ Partial Public Class Form1
         Me.NumericUpDown8.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.NumericUpDown8.ForeColor = System.Drawing.Color.Black
         Me.NumericUpDown8.Location = New System.Drawing.Point(215, 20)
+        Me.NumericUpDown8.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
+        Me.NumericUpDown8.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown8.Name = "NumericUpDown8"
         Me.NumericUpDown8.Size = New System.Drawing.Size(71, 22)
         Me.NumericUpDown8.TabIndex = 13
         Me.NumericUpDown8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown8.Value = New Decimal(New Integer() {15, 0, 0, 0})
         '
         'kryptonlabel21
         '
@@ -445,6 +449,7 @@ Partial Public Class Form1
         Me.ComboBox9.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ComboBox9.FormattingEnabled = True
+        Me.ComboBox9.Items.AddRange(New Object() {"None", "Standard", "ClearType"})
         Me.ComboBox9.Location = New System.Drawing.Point(17, 48)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(228, 22)
@@ -737,5 +742,270 @@ Partial Public Class Form1
         Me.kryptonCheckBox62.Size = New System.Drawing.Size(169, 20)
         Me.kryptonCheckBox62.TabIndex = 2
         Me.kryptonCheckBox62.Values.Text = "Don't Start In Media Guide"
+    End Sub
+
+    Const MemoryManagement As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"
+    Const FileSystem As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem"
+    Const PriorityControl As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\PriorityControl"
+    Const Tcpip As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters"
+    Const Psched As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\Psched"
+    Const Desktop As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
+    Const ExplorerAdvanced As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
+    Const InternetExplorer As String = "HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer"
+    Const InternetSettings As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings"
+    Const Infodelivery As String = "HKEY_CURRENT_USER\Software\Policies\Microsoft\Internet Explorer\Infodelivery\Restrictions"
+    Const MediaPlayer As String = "HKEY_CURRENT_USER\Software\Microsoft\MediaPlayer\Preferences"
+    Const MediaPlayerPolicies As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\WindowsMediaPlayer"
+
+    ' GlobalMaxTcpWindowSize for each connection of "Auto Optimize For:", as Dialog1 sizes them by speed.
+    ReadOnly ConnectionWindowSizes() As Integer = {16616, 17520, 64240, 256960, 1027840}
+
+    ' Mozilla Firefox preferences and their values for each optimization of ComboBox10.
+    ReadOnly FirefoxPrefs(,) As String = { _
+        {"network.http.pipelining", "true", "true", "true", "true"}, _
+        {"network.http.proxy.pipelining", "true", "true", "true", "true"}, _
+        {"network.http.pipelining.maxrequests", "8", "4", "8", "4"}, _
+        {"network.http.max-connections", "48", "32", "48", "32"}, _
+        {"network.http.max-persistent-connections-per-server", "8", "4", "8", "4"}, _
+        {"nglayout.initialpaint.delay", "0", "0", "250", "250"}, _
+        {"content.notify.backoffcount", "5", "5", "5", "5"}, _
+        {"content.notify.interval", "750000", "1000000", "1000000", "1000000"}, _
+        {"content.switch.threshold", "750000", "1000000", "1000000", "1000000"}, _
+        {"content.max.tokenizing.time", "2250000", "3000000", "3000000", "3000000"}, _
+        {"browser.cache.memory.capacity", "65536", "65536", "16384", "16384"}}
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        b1_Click(b1, e)
+        KryptonCheckButton1_Click(KryptonCheckButton1, e)
+        KryptonCheckButton3_Click(KryptonCheckButton3, e)
+    End Sub
+
+    Private Sub b1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1.Click, b2.Click, b3.Click, b4.Click, b5.Click, b6.Click, b7.Click, b8.Click
+        Dim sections() As Panel = {PerfPan, SysPan, IntBoost, IntExp, MozFir, WMP, WinUt, useful_tools_panel}
+        Dim buttons() As ComponentFactory.Krypton.Toolkit.KryptonCheckButton = {b1, b2, b3, b4, b5, b6, b7, b8}
+        For i As Integer = 0 To buttons.Length - 1
+            buttons(i).Checked = buttons(i) Is sender
+            sections(i).Visible = buttons(i) Is sender
+        Next
+    End Sub
+
+    Private Sub KryptonCheckButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonCheckButton1.Click, KryptonCheckButton2.Click
+        ShowPage(sender Is KryptonCheckButton1, KryptonCheckButton1, KryptonCheckButton2, _
+            New Control() {GroupBox11, GroupBox17, GroupBox10, GroupBox8, GroupBox13, GroupBox1, GroupBox26}, _
+            New Control() {GroupBox9, GroupBox6, GroupBox12})
+    End Sub
+
+    Private Sub KryptonCheckButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonCheckButton3.Click, KryptonCheckButton4.Click
+        ShowPage(sender Is KryptonCheckButton3, KryptonCheckButton3, KryptonCheckButton4, _
+            New Control() {GroupBox15, GroupBox16, GroupBox14}, New Control() {GroupBox4})
+    End Sub
+
+    Private Sub ShowPage(ByVal first As Boolean, ByVal button1 As CheckBox, ByVal button2 As CheckBox, ByVal page1() As Control, ByVal page2() As Control)
+        button1.Checked = first
+        button2.Checked = Not first
+        For Each box As Control In page1
+            box.Visible = first
+        Next
+        For Each box As Control In page2
+            box.Visible = Not first
+        Next
+    End Sub
+
+    Private Sub KryptonButton4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton4.Click
+        Me.Close()
+    End Sub
+
+    Private Sub KryptonButton26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton26.Click
+        Dialog1.ShowDialog()
+    End Sub
+
+    Private Sub SetTweak(ByVal ticked As Boolean, ByVal key As String, ByVal name As String, ByVal value As Object)
+        If ticked Then My.Computer.Registry.SetValue(key, name, value)
+    End Sub
+
+    Private Sub KryptonButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
+        ' Performance Tweaks I
+        SetTweak(kryptonCheckBox22.Checked, MemoryManagement, "IoPageLockLimit", CInt(Val(TextBox1.Text)) * 1048576)
+        SetTweak(ComboBox5.SelectedIndex >= 0, MemoryManagement, "PagedPoolSize", If(ComboBox5.SelectedIndex = 0, 0, -1))
+        SetTweak(True, FileSystem & "\CDFS", "Prefetch", CInt(Val(If(ComboBox6.SelectedIndex >= 0, ComboBox6.Text, TextBox3.Text))))
+        SetTweak(True, FileSystem & "\CDFS", "CacheSize", CInt(Val(If(ComboBox8.SelectedIndex >= 0, ComboBox8.Text, TextBox4.Text))))
+        SetTweak(ComboBox3.SelectedIndex >= 0, FileSystem, "NtfsMftZoneReservation", ComboBox3.SelectedIndex + 1)
+        SetTweak(kryptonCheckBox2.Checked, MemoryManagement & "\PrefetchParameters", "EnablePrefetcher", If(ComboBox1.SelectedIndex < 0, 3, ComboBox1.SelectedIndex + 1))
+        SetTweak(kryptonCheckBox3.Checked, MemoryManagement & "\PrefetchParameters", "EnableSuperfetch", If(ComboBox2.SelectedIndex < 0, 3, ComboBox2.SelectedIndex + 1))
+        SetTweak(kryptonCheckBox1.Checked, MemoryManagement, "DisablePagingExecutive", 1)
+        SetTweak(kryptonRadioButton6.Checked, MemoryManagement, "LargeSystemCache", 0)
+        SetTweak(kryptonRadioButton4.Checked, MemoryManagement, "LargeSystemCache", 1)
+        SetTweak(kryptonCheckBox39.Checked, ExplorerAdvanced, "SeparateProcess", 1)
+        ' Performance Tweaks II
+        SetTweak(True, MemoryManagement, "SecondLevelDataCache", CInt(If(ComboBox4.SelectedIndex >= 0, Val(ComboBox4.Text), NumericUpDown11.Value)))
+        SetTweak(kryptonRadioButton1.Checked, PriorityControl, "Win32PrioritySeparation", 24)
+        SetTweak(kryptonRadioButton3.Checked, PriorityControl, "Win32PrioritySeparation", 40)
+        SetTweak(kryptonRadioButton2.Checked, PriorityControl, "Win32PrioritySeparation", 2)
+        SetTweak(kryptonRadioButton5.Checked, PriorityControl, "Win32PrioritySeparation", 38)
+        SetTweak(kryptonCheckBox34.Checked, FileSystem, "NtfsMemoryUsage", 2)
+        SetTweak(kryptonCheckBox33.Checked, FileSystem, "NtfsDisableEncryption", 1)
+        SetTweak(kryptonCheckBox32.Checked, FileSystem, "NtfsDisableCompression", 1)
+        SetTweak(kryptonCheckBox5.Checked, FileSystem, "NtfsDisableLastAccessUpdate", 1)
+        SetTweak(kryptonCheckBox6.Checked, FileSystem, "NtfsDisable8dot3NameCreation", 1)
+        SetTweak(kryptonCheckBox12.Checked, PriorityControl, "IRQ8Priority", 1)
+        SetTweak(kryptonCheckBox11.Checked, "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\WOW", "DefaultSeparateVDM", "yes")
+        SetTweak(kryptonCheckBox4.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\AlwaysUnloadDLL", "", "1")
+        SetTweak(kryptonCheckBox38.Checked, FileSystem, "NtfsEncryptPagingFile", 0)
+        ' Windows Tweaks I
+        SetTweak(kryptonCheckBox9.Checked, ExplorerAdvanced, "Start_SearchFiles", 0)
+        SetTweak(True, Desktop, "MenuShowDelay", CStr(NumericUpDown1.Value))
+        SetTweak(True, "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Executive", "AdditionalCriticalWorkerThreads", CInt(NumericUpDown6.Value))
+        SetTweak(True, "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Executive", "AdditionalDelayedWorkerThreads", CInt(NumericUpDown7.Value))
+        SetTweak(kryptonCheckBox17.Checked, Desktop, "AutoEndTasks", "1")
+        SetTweak(kryptonCheckBox16.Checked, MemoryManagement, "ClearPageFileAtShutdown", 1)
+        SetTweak(True, Desktop, "HungAppTimeout", CStr(NumericUpDown2.Value))
+        SetTweak(True, Desktop, "WaitToKillAppTimeout", CStr(NumericUpDown4.Value))
+        SetTweak(True, "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", CStr(NumericUpDown3.Value))
+        ' Windows Tweaks II
+        SetTweak(kryptonCheckBox15.Checked, "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoLowDiskSpaceChecks", 1)
+        SetTweak(kryptonCheckBox13.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Dfrg\BootOptimizeFunction", "Enable", "Y")
+        SetTweak(kryptonCheckBox19.Checked, ExplorerAdvanced, "EnableBalloonTips", 0)
+        SetTweak(kryptonCheckBox14.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\OptimalLayout", "EnableAutoLayout", 1)
+        SetTweak(kryptonCheckBox18.Checked, "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Cdrom", "AutoRun", 1)
+        SetTweak(kryptonCheckBox21.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon", "EnableQuickReboot", "1")
+        SetTweak(kryptonCheckBox10.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", "EnableLUA", 0)
+        SetTweak(kryptonCheckBox8.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", "ConsentPromptBehaviorAdmin", 0)
+        SetTweak(ComboBox9.SelectedIndex >= 0, Desktop, "FontSmoothing", If(ComboBox9.SelectedIndex = 0, "0", "2"))
+        SetTweak(ComboBox9.SelectedIndex >= 0, Desktop, "FontSmoothingType", ComboBox9.SelectedIndex)
+        SetTweak(True, "HKEY_CURRENT_USER\Software\Microsoft\Windows\DWM", "Max3DWindows", CInt(NumericUpDown8.Value))
+        ' Internet Optimizer
+        SetTweak(kryptonCheckBox23.Checked, Tcpip, "TcpWindowSize", CInt(Val(TextBox9.Text)))
+        SetTweak(kryptonCheckBox24.Checked, Tcpip, "Tcp1323Opts", 1)
+        SetTweak(kryptonCheckBox25.Checked, Tcpip, "EnablePMTUDiscovery", 1)
+        SetTweak(kryptonCheckBox51.Checked, Tcpip, "EnablePMTUBHDetect", 0)
+        SetTweak(kryptonCheckBox26.Checked, Tcpip, "SackOpts", 1)
+        SetTweak(kryptonCheckBox28.Checked, Tcpip, "TcpMaxDupAcks", 2)
+        SetTweak(kryptonCheckBox29.Checked, Tcpip, "DisableTaskOffload", 0)
+        SetTweak(kryptonCheckBox58.Checked, Tcpip, "KeepAliveTime", 300000)
+        SetTweak(kryptonCheckBox30.Checked, ExplorerAdvanced, "NoNetCrawling", 1)
+        SetTweak(kryptonCheckBox35.Checked, Psched, "MaxOutstandingSends", CInt(Val(TextBox2.Text)))
+        SetTweak(kryptonCheckBox36.Checked, Psched, "NonBestEffortLimit", CInt(Val(TextBox5.Text)))
+        SetTweak(kryptonCheckBox7.Checked, Tcpip, "TcpNumConnections", CInt(Val(TextBox6.Text)))
+        SetTweak(ComboBox7.SelectedIndex >= 0, Tcpip, "GlobalMaxTcpWindowSize", ConnectionWindowSizes(Math.Max(ComboBox7.SelectedIndex, 0)))
+        ' Internet Explorer
+        SetTweak(kryptonCheckBox49.Checked, InternetExplorer & "\Main", "NoUpdateCheck", 1)
+        SetTweak(kryptonCheckBox50.Checked, Infodelivery, "NoScheduledUpdates", 1)
+        SetTweak(kryptonCheckBox59.Checked, InternetExplorer & "\Main", "Use Search Asst", "no")
+        SetTweak(kryptonCheckBox52.Checked, InternetExplorer & "\TabbedBrowsing", "PopupsUseNewWindow", 2)
+        SetTweak(kryptonCheckBox53.Checked, InternetSettings & "\Cache", "Persistent", 0)
+        SetTweak(kryptonCheckBox27.Checked, InternetSettings, "DisablePasswordCaching", 1)
+        SetTweak(kryptonCheckBox56.Checked, InternetExplorer & "\Main", "AlwaysShowMenus", 1)
+        SetTweak(kryptonCheckBox37.Checked, InternetExplorer & "\Toolbar\WebBrowser", "ITBar7Position", 1)
+        SetTweak(kryptonCheckBox20.Checked, "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\AutoComplete", "AutoSuggest", "no")
+        SetTweak(kryptonCheckBox55.Checked, Infodelivery, "NoSubscriptionContent", 1)
+        SetTweak(True, InternetSettings, "MaxConnectionsPerServer", CInt(NumericUpDown5.Value))
+        SetTweak(True, InternetSettings, "MaxConnectionsPer1_0Server", CInt(NumericUpDown5.Value))
+        ' Windows Media Player
+        SetTweak(kryptonCheckBox65.Checked, MediaPlayerPolicies, "DisableAutoUpdate", 1)
+        SetTweak(kryptonCheckBox70.Checked, MediaPlayer, "AutoAddMusicToLibrary", 0)
+        SetTweak(kryptonCheckBox61.Checked, MediaPlayerPolicies, "PreventCDDVDMetadataRetrieval", 1)
+        SetTweak(kryptonCheckBox66.Checked, MediaPlayer, "DisableMRU", 1)
+        SetTweak(kryptonCheckBox63.Checked, MediaPlayer, "CDRecordMP3", 1)
+        SetTweak(kryptonCheckBox68.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\WMDRM", "DisableOnline", 1)
+        SetTweak(kryptonCheckBox62.Checked, MediaPlayer, "StartInMediaGuide", 0)
+        SetTweak(kryptonCheckBox57.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\MediaPlayer\Player\Settings", "EnableDVDUI", "Yes")
+        SetTweak(kryptonCheckBox54.Checked, MediaPlayer, "SilentAcquisition", 0)
+        SetTweak(kryptonCheckBox69.Checked, MediaPlayer, "UsageTracking", 0)
+        SetTweak(kryptonCheckBox64.Checked, "HKEY_CURRENT_USER\Software\Policies\Microsoft\WindowsMediaPlayer", "DisableMRU", 1)
+        SetTweak(kryptonCheckBox67.Checked, MediaPlayerPolicies, "PreventCodecDownload", 1)
+        SetTweak(kryptonCheckBox31.Checked, "HKEY_LOCAL_MACHINE\SOFTWARE\Classes\CLSID\{87D62D94-71B3-4b9a-9489-5FE6850DC73E}\InProcServer32", "", "")
+        MsgBox("The tweaks are applied. Restart Windows for all of them to take effect.", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub b9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b9.Click
+        For Each section As Control In New Control() {PerfPan, SysPan, IntBoost, IntExp, WMP}
+            TickCheckBoxes(section)
+        Next
+        KryptonButton3_Click(sender, e)
+    End Sub
+
+    Private Sub TickCheckBoxes(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is ComponentFactory.Krypton.Toolkit.KryptonCheckBox Then CType(child, CheckBox).Checked = True
+            TickCheckBoxes(child)
+        Next
+    End Sub
+
+    Private Sub WindowsUtility_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton7.Click, KryptonButton8.Click, KryptonButton9.Click, KryptonButton10.Click, KryptonButton14.Click, KryptonButton13.Click, KryptonButton12.Click, KryptonButton11.Click, KryptonButton18.Click, KryptonButton17.Click, KryptonButton16.Click, KryptonButton15.Click, KryptonButton22.Click, KryptonButton21.Click, KryptonButton20.Click, KryptonButton19.Click, KryptonButton23.Click, KryptonButton24.Click, b99.Click
+        Select Case True
+            Case sender Is KryptonButton7 : Process.Start("dfrgui.exe")
+            Case sender Is KryptonButton8 : Process.Start("regedit.exe")
+            Case sender Is KryptonButton9 : Process.Start("sdclt.exe")
+            Case sender Is KryptonButton10 : Process.Start("msconfig.exe")
+            Case sender Is KryptonButton14 : Process.Start("chkdsk.exe")
+            Case sender Is KryptonButton13 : Process.Start("OptionalFeatures.exe")
+            Case sender Is KryptonButton12 : Process.Start("SystemPropertiesAdvanced.exe")
+            Case sender Is KryptonButton11 : Process.Start("msra.exe")
+            Case sender Is KryptonButton18 : Process.Start("msinfo32.exe")
+            Case sender Is KryptonButton17 : Process.Start("control.exe", "userpasswords")
+            Case sender Is KryptonButton16 : Process.Start("eventvwr.exe")
+            Case sender Is KryptonButton15 : Process.Start("DpiScaling.exe")
+            Case sender Is KryptonButton22 : Process.Start("colorcpl.exe")
+            Case sender Is KryptonButton21 : Process.Start("mstsc.exe")
+            Case sender Is KryptonButton20 : Process.Start("control.exe", "/name Microsoft.EaseOfAccessCenter")
+            Case sender Is KryptonButton19 : Process.Start("perfmon.exe")
+            Case sender Is KryptonButton23 : Process.Start("dxdiag.exe")
+            Case sender Is KryptonButton24 : Process.Start("cleanmgr.exe")
+            Case sender Is b99 : Process.Start("rstrui.exe")
+        End Select
+    End Sub
+
+    Private Sub KryptonButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+        Process.Start("bcdedit.exe", "/set {current} nx AlwaysOff").WaitForExit()
+        MsgBox("DEP is turned off. Restart your computer for the change to take effect.", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub KryptonButton5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton5.Click, KryptonButton6.Click
+        Process.Start("netsh.exe", "interface tcp set global autotuninglevel=" & If(sender Is KryptonButton5, "normal", "disabled"))
+    End Sub
+
+    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        Process.Start("explorer.exe", "https://www.paypal.com/donate")
+    End Sub
+
+    Private Function FirefoxProfiles() As String()
+        Dim profiles As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Mozilla", "Firefox", "Profiles")
+        If Not IO.Directory.Exists(profiles) Then Return New String() {}
+        Return IO.Directory.GetDirectories(profiles)
+    End Function
+
+    Private Sub KryptonButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
+        If ComboBox10.SelectedIndex < 0 Then
+            MsgBox("Select an optimization first.", MsgBoxStyle.Exclamation)
+            Return
+        End If
+        Dim userJs As New System.Text.StringBuilder
+        For row As Integer = 0 To FirefoxPrefs.GetUpperBound(0)
+            userJs.AppendLine("user_pref(""" & FirefoxPrefs(row, 0) & """, " & FirefoxPrefs(row, ComboBox10.SelectedIndex + 1) & ");")
+        Next
+        For Each profile As String In FirefoxProfiles()
+            IO.File.WriteAllText(IO.Path.Combine(profile, "user.js"), userJs.ToString())
+        Next
+        MsgBox("Mozilla Firefox is optimized.", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub KryptonButton25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton25.Click
+        For Each profile As String In FirefoxProfiles()
+            IO.File.Delete(IO.Path.Combine(profile, "user.js"))
+            ' Firefox copies user.js into prefs.js when it runs: take those preferences out of prefs.js too.
+            Dim prefsJs As String = IO.Path.Combine(profile, "prefs.js")
+            If IO.File.Exists(prefsJs) Then
+                Dim kept As New List(Of String)
+                For Each line As String In IO.File.ReadAllLines(prefsJs)
+                    Dim ours As Boolean = False
+                    For row As Integer = 0 To FirefoxPrefs.GetUpperBound(0)
+                        ours = ours OrElse line.StartsWith("user_pref(""" & FirefoxPrefs(row, 0) & """,")
+                    Next
+                    If Not ours Then kept.Add(line)
+                Next
+                IO.File.WriteAllLines(prefsJs, kept.ToArray())
+            End If
+        Next
+        MsgBox("The Mozilla Firefox tweaks are undone.", MsgBoxStyle.Information)
     End Sub
 End Class
