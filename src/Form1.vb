@@ -886,7 +886,7 @@ Partial Public Class Form1
         SetTweak(kryptonCheckBox35.Checked, Psched, "MaxOutstandingSends", CInt(Val(TextBox2.Text)))
         SetTweak(kryptonCheckBox36.Checked, Psched, "NonBestEffortLimit", CInt(Val(TextBox5.Text)))
         SetTweak(kryptonCheckBox7.Checked, Tcpip, "TcpNumConnections", CInt(Val(TextBox6.Text)))
-        SetTweak(ComboBox7.SelectedIndex >= 0, Tcpip, "GlobalMaxTcpWindowSize", ConnectionWindowSizes(Math.Max(ComboBox7.SelectedIndex, 0)))
+        If ComboBox7.SelectedIndex >= 0 Then My.Computer.Registry.SetValue(Tcpip, "GlobalMaxTcpWindowSize", ConnectionWindowSizes(ComboBox7.SelectedIndex))
         ' Internet Explorer
         SetTweak(kryptonCheckBox49.Checked, InternetExplorer & "\Main", "NoUpdateCheck", 1)
         SetTweak(kryptonCheckBox50.Checked, Infodelivery, "NoScheduledUpdates", 1)
