@@ -1,6 +1,7 @@
 ' STAND-IN for the ComponentFactory Krypton toolkit, which no package registry serves here.
 ' Plain Windows Forms controls with only the members that CyreVik's forms use; the palettes and
-' styles are kept as values and not drawn.
+' styles are kept as values and not drawn. Check boxes, radio buttons and labels size to their
+' text by default, as the toolkit's do.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -106,23 +107,39 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonCheckBox
         Inherits CheckBox
         Public ReadOnly Property Values() As New KryptonValues(Me)
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
     End Class
 
     Public Class KryptonRadioButton
         Inherits RadioButton
         Public ReadOnly Property Values() As New KryptonValues(Me)
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
     End Class
 
     Public Class KryptonLabel
         Inherits Label
         Public ReadOnly Property Values() As New KryptonValues(Me)
         Public Property LabelStyle() As LabelStyle
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
     End Class
 
     Public Class KryptonLinkLabel
         Inherits LinkLabel
         Public ReadOnly Property Values() As New KryptonValues(Me)
         Public Property LabelStyle() As LabelStyle
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
     End Class
 
     Public Class KryptonHeader
