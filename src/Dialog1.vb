@@ -7,9 +7,9 @@ Public Class Dialog1
 
     Private Sub KryptonButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Dim speed As Integer = TrackBar1.Value
-        ' First matching Case wins, so order matters: speeds between the exact values (e.g. 400 or
-        ' 1000) fall to "Is < 2500" and get 128480. The slider's 56–30000 range means some Case
-        ' always matches.
+        ' First matching Case wins, so order matters: a speed between the listed ones (e.g. 400 or
+        ' 1000) gets the size of the next listed speed up. The slider's 56–30000 range means some
+        ' Case always matches.
         Select Case speed
             Case 56 ' Value: 16616
                 Form1.TextBox9.Text = 16616
@@ -17,15 +17,15 @@ Public Class Dialog1
                 Form1.TextBox9.Text = 17520
             Case 384 ' Value: 24820
                 Form1.TextBox9.Text = 24820
-            Case 512 ' Value: 32120
+            Case Is <= 512 ' Value: 32120
                 Form1.TextBox9.Text = 32120
-            Case 640 ' Value: 40880
+            Case Is <= 640 ' Value: 40880
                 Form1.TextBox9.Text = 40880
-            Case 768 ' Value: 48180
+            Case Is <= 768 ' Value: 48180
                 Form1.TextBox9.Text = 48180
-            Case 1024 ' Value: 64240
+            Case Is <= 1024 ' Value: 64240
                 Form1.TextBox9.Text = 64240
-            Case 1280 ' Value: 128480
+            Case Is <= 1280 ' Value: 128480
                 Form1.TextBox9.Text = 128480
             Case Is < 2500 ' Value: 128480
                 Form1.TextBox9.Text = 128480

@@ -64,6 +64,12 @@ Public Class WindowTests
                 End Sub)
             Assert.Equal({"Choose connection speed..."}, opened)
             Assert.Equal("32120", w.TextBox9.Text)
+            program.Click(w.KryptonButton26, _
+                Sub(dialog)
+                    CType(dialog, CyreVik.Dialog1).TrackBar1.Value = 1000
+                    CType(dialog, CyreVik.Dialog1).KryptonButton1.PerformClick()
+                End Sub)
+            Assert.Equal("64240", w.TextBox9.Text)
         End Using
     End Sub
 End Class
