@@ -825,7 +825,8 @@ Partial Public Class Form1
 
     Private Sub KryptonButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
         ' Performance Tweaks I
-        SetTweak(kryptonCheckBox22.Checked, MemoryManagement, "IoPageLockLimit", CInt(Val(TextBox1.Text)) * 1048576)
+        ' IoPageLockLimit is a DWORD of bytes: from 2048 MB on, the value takes the DWORD's unsigned range.
+        SetTweak(kryptonCheckBox22.Checked, MemoryManagement, "IoPageLockLimit", BitConverter.ToInt32(BitConverter.GetBytes(CUInt(CLng(Val(TextBox1.Text)) * 1048576)), 0))
         SetTweak(ComboBox5.SelectedIndex >= 0, MemoryManagement, "PagedPoolSize", If(ComboBox5.SelectedIndex = 0, 0, -1))
         SetTweak(True, FileSystem & "\CDFS", "Prefetch", CInt(Val(If(ComboBox6.SelectedIndex >= 0, ComboBox6.Text, TextBox3.Text))))
         SetTweak(True, FileSystem & "\CDFS", "CacheSize", CInt(Val(If(ComboBox8.SelectedIndex >= 0, ComboBox8.Text, TextBox4.Text))))

@@ -18,7 +18,7 @@ Public Class TweakTests
 
     <Fact>
     Public Sub ApplyTweaksWritesWhatIsSetAndLeavesUntickedBoxesAlone()
-        Forget(MemoryManagement, "DisablePagingExecutive", "LargeSystemCache")
+        Forget(MemoryManagement, "DisablePagingExecutive", "LargeSystemCache", "IoPageLockLimit")
         Forget(MemoryManagement & "\PrefetchParameters", "EnablePrefetcher")
         Forget(FileSystem, "NtfsMftZoneReservation", "NtfsDisableEncryption")
         Forget(Tcpip, "TcpWindowSize")
@@ -33,6 +33,8 @@ Public Class TweakTests
                             w.kryptonCheckBox23.Checked = True
                             w.TextBox9.Text = "64240"
                             w.NumericUpDown1.Value = 200
+                            w.kryptonCheckBox22.Checked = True
+                            w.TextBox1.Text = "2048"
                         End Sub)
             Assert.Single(program.Click(w.KryptonButton3))
         End Using
@@ -43,6 +45,7 @@ Public Class TweakTests
         Assert.Equal(64240, Registry.GetValue(Tcpip, "TcpWindowSize", Nothing))
         Assert.Equal("200", Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MenuShowDelay", Nothing))
         Assert.Null(Registry.GetValue(FileSystem, "NtfsDisableEncryption", Nothing))
+        Assert.Equal(&H80000000, Registry.GetValue(MemoryManagement, "IoPageLockLimit", Nothing))
     End Sub
 
     <Fact>
