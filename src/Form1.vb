@@ -957,7 +957,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
-        Process.Start("bcdedit.exe", "/set {current} nx AlwaysOff").WaitForExit()
+        Dim bcdedit As Process = Process.Start("bcdedit.exe", "/set {current} nx AlwaysOff")
+        bcdedit.WaitForExit()
+        If bcdedit.ExitCode <> 0 Then
+            MsgBox("DEP could not be turned off. Run the program as administrator and try again.", MsgBoxStyle.Critical)
+            Return
+        End If
         MsgBox("DEP is turned off. Restart your computer for the change to take effect.", MsgBoxStyle.Information)
     End Sub
 

@@ -37,7 +37,7 @@ Public NotInheritable Class RunningProgram
         Window.Invoke(action)
     End Sub
 
-    ''' <summary>Clicks a control; each window the click opens is handed to answer, or closed. Returns their titles.</summary>
+    ''' <summary>Clicks a control; each window the click opens is handed to answer, or closed. Returns their titles, or a message box's text.</summary>
     Public Function Click(ByVal control As Control, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
         Dim opened As New List(Of String)
         Dim onClick As MethodInfo = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -45,7 +45,9 @@ Public NotInheritable Class RunningProgram
         Do Until clicking.IsCompleted
             Dim other As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot Window AndAlso f.Visible)
             If other IsNot Nothing Then
-                opened.Add(CStr(other.Invoke(New Func(Of String)(Function() other.Text))))
+                ' Mono's message box keeps its text in this field.
+                Dim message As FieldInfo = other.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                opened.Add(CStr(other.Invoke(New Func(Of String)(Function() If(message Is Nothing, other.Text, CStr(message.GetValue(other)))))))
                 If answer Is Nothing Then other.Invoke(New Action(AddressOf other.Close)) Else other.Invoke(answer, other)
                 WaitFor(Function() Not other.Visible OrElse other.IsDisposed)
             End If

@@ -36,6 +36,26 @@ Public Class WindowsProgramTests
     End Sub
 
     <Fact>
+    Public Sub DisableDepThatBcdeditRefusesSaysSo()
+        Dim refusing As String = Path.Combine(Path.GetTempPath(), "refusing-bcdedit")
+        Directory.CreateDirectory(refusing)
+        File.WriteAllText(Path.Combine(refusing, "bcdedit.exe"), "#!/bin/sh" & vbLf & "exit 1" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(refusing, "bcdedit.exe")).WaitForExit()
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", refusing & ":" & searchPath)
+        Try
+            Using program As New RunningProgram()
+                program.Click(program.Window.b2)
+                program.Click(program.Window.KryptonCheckButton4)
+                Assert.Equal({"DEP could not be turned off. Run the program as administrator and try again."}, program.Click(program.Window.KryptonButton1))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+            Directory.Delete(refusing, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AutoTuningButtonsSetTheReceiveWindowLevel()
         Started(Function(w) New Control() {w.b3, w.KryptonButton5, w.KryptonButton6}, _
             {"netsh.exe interface tcp set global autotuninglevel=normal", "netsh.exe interface tcp set global autotuninglevel=disabled"})
