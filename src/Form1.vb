@@ -985,32 +985,40 @@ Partial Public Class Form1
             MsgBox("Select an optimization first.", MsgBoxStyle.Exclamation)
             Return
         End If
+        Dim profiles() As String = FirefoxProfiles()
+        If profiles.Length = 0 Then
+            MsgBox("No Mozilla Firefox profile was found.", MsgBoxStyle.Exclamation)
+            Return
+        End If
         Dim userJs As New System.Text.StringBuilder
         For row As Integer = 0 To FirefoxPrefs.GetUpperBound(0)
             userJs.AppendLine("user_pref(""" & FirefoxPrefs(row, 0) & """, " & FirefoxPrefs(row, ComboBox10.SelectedIndex + 1) & ");")
         Next
-        For Each profile As String In FirefoxProfiles()
-            IO.File.WriteAllText(IO.Path.Combine(profile, "user.js"), userJs.ToString())
+        For Each profile As String In profiles
+            ' The user's own user.js stays, its last line ended, and ours follows it: a preference's last value wins.
+            Dim userJsFile As String = IO.Path.Combine(profile, "user.js")
+            If IO.File.Exists(userJsFile) Then IO.File.WriteAllLines(userJsFile, IO.File.ReadAllLines(userJsFile))
+            IO.File.AppendAllText(userJsFile, userJs.ToString())
         Next
         MsgBox("Mozilla Firefox is optimized.", MsgBoxStyle.Information)
     End Sub
 
     Private Sub KryptonButton25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton25.Click
         For Each profile As String In FirefoxProfiles()
-            IO.File.Delete(IO.Path.Combine(profile, "user.js"))
-            ' Firefox copies user.js into prefs.js when it runs: take those preferences out of prefs.js too.
-            Dim prefsJs As String = IO.Path.Combine(profile, "prefs.js")
-            If IO.File.Exists(prefsJs) Then
-                Dim kept As New List(Of String)
-                For Each line As String In IO.File.ReadAllLines(prefsJs)
-                    Dim ours As Boolean = False
-                    For row As Integer = 0 To FirefoxPrefs.GetUpperBound(0)
-                        ours = ours OrElse line.StartsWith("user_pref(""" & FirefoxPrefs(row, 0) & """,")
+            ' Take those preferences out of user.js, keeping the user's own, and out of prefs.js, where Firefox copies them when it runs.
+            For Each prefsJs As String In New String() {IO.Path.Combine(profile, "user.js"), IO.Path.Combine(profile, "prefs.js")}
+                If IO.File.Exists(prefsJs) Then
+                    Dim kept As New List(Of String)
+                    For Each line As String In IO.File.ReadAllLines(prefsJs)
+                        Dim ours As Boolean = False
+                        For row As Integer = 0 To FirefoxPrefs.GetUpperBound(0)
+                            ours = ours OrElse line.StartsWith("user_pref(""" & FirefoxPrefs(row, 0) & """,")
+                        Next
+                        If Not ours Then kept.Add(line)
                     Next
-                    If Not ours Then kept.Add(line)
-                Next
-                IO.File.WriteAllLines(prefsJs, kept.ToArray())
-            End If
+                    IO.File.WriteAllLines(prefsJs, kept.ToArray())
+                End If
+            Next
         Next
         MsgBox("The Mozilla Firefox tweaks are undone.", MsgBoxStyle.Information)
     End Sub
