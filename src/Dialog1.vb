@@ -6,34 +6,33 @@ Public Class Dialog1
     End Sub
 
     Private Sub KryptonButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
-        Dim speed As Integer = TrackBar1.Value
         ' First matching Case wins, so order matters: a speed between the listed ones (e.g. 400 or
         ' 1000) gets the size of the next listed speed up. The slider's 56–30000 range means some
         ' Case always matches.
-        Select Case speed
-            Case 56 ' Value: 16616
+        Select Case TrackBar1.Value
+            Case 56
                 Form1.TextBox9.Text = 16616
-            Case Is < 384 ' Value: 17520
+            Case Is < 384
                 Form1.TextBox9.Text = 17520
-            Case 384 ' Value: 24820
+            Case 384
                 Form1.TextBox9.Text = 24820
-            Case Is <= 512 ' Value: 32120
+            Case Is <= 512
                 Form1.TextBox9.Text = 32120
-            Case Is <= 640 ' Value: 40880
+            Case Is <= 640
                 Form1.TextBox9.Text = 40880
-            Case Is <= 768 ' Value: 48180
+            Case Is <= 768
                 Form1.TextBox9.Text = 48180
-            Case Is <= 1024 ' Value: 64240
+            Case Is <= 1024
                 Form1.TextBox9.Text = 64240
-            Case Is <= 1280 ' Value: 128480
+            Case Is <= 1280
                 Form1.TextBox9.Text = 128480
-            Case Is < 2500 ' Value: 128480
+            Case Is < 2500
                 Form1.TextBox9.Text = 128480
-            Case Is <= 6000 ' Value: 256960
+            Case Is <= 6000
                 Form1.TextBox9.Text = 256960
-            Case Is <= 12000 ' Value: 513920
+            Case Is <= 12000
                 Form1.TextBox9.Text = 513920
-            Case Is <= 30000 ' Value: 1027840
+            Case Is <= 30000
                 Form1.TextBox9.Text = 1027840
         End Select
         Me.Close()
