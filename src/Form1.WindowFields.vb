@@ -2,20 +2,9 @@ Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
 #Region " Campos "
-    ''' <summary>
-    ''' Every field is WithEvents, so assigning a new control to one moves its Handles-bound
-    ''' handlers to the new instance. Assigning Nothing leaves those handlers attached to nothing.
-    ''' </summary>
     Friend WithEvents KryptonCheckButton1 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
-    ''' <summary>
-    ''' Handles clauses can only name WithEvents fields. Dropping WithEvents from a field, or
-    ''' renaming it, breaks every Handles clause in the other parts of Form1 that refers to it.
-    ''' </summary>
     Friend WithEvents KryptonCheckButton4 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
     Friend WithEvents KryptonCheckButton3 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
-    ''' <summary>
-    ''' Friend lets any code in the same assembly reach these controls, not only the parts of Form1.
-    ''' </summary>
     Friend WithEvents KryptonButton1 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
@@ -29,10 +18,6 @@ Partial Public Class Form1
     Friend WithEvents KryptonLinkLabel9 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
     Friend WithEvents KryptonButton6 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents KryptonButton5 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    ''' <summary>
-    ''' This and useful_tools_panel are plain Windows Forms panels, not Krypton panels, so the
-    ''' Krypton palette does not restyle them.
-    ''' </summary>
     Friend WithEvents WinUt As System.Windows.Forms.Panel
     Friend WithEvents KryptonHeader1 As ComponentFactory.Krypton.Toolkit.KryptonHeader
     Friend WithEvents KryptonButton19 As ComponentFactory.Krypton.Toolkit.KryptonButton
@@ -59,16 +44,8 @@ Partial Public Class Form1
     Friend WithEvents KryptonButton25 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents KryptonLabel25 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonButton26 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    ''' <summary>
-    ''' The short names b99 and b1 to b8 are the names the handlers bind to. A rename here must be
-    ''' matched wherever they are used.
-    ''' </summary>
     Friend WithEvents b99 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents b9 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    ''' <summary>
-    ''' These are check buttons, which keep a Checked state between clicks, unlike the KryptonButton
-    ''' fields.
-    ''' </summary>
     Friend WithEvents b8 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
     Friend WithEvents b7 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
     Friend WithEvents b6 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
